@@ -28,4 +28,22 @@ Module DFMemberCommon
     ''' Holds Date.MinValue until assigned.
     ''' </summary>
     Public dateActivationDay As Date
+
+    ''' <summary>
+    ''' 读取会员表标题行以下的各行, 返回每个会员最后一行的信息(电话, QQ, 余额)
+    ''' </summary>
+    Public Function GetLastMemberInfo(ByVal sheet As IXLWorksheet) As Dictionary(Of String, MemberType)
+        Dim members As New Dictionary(Of String, MemberType)
+        For Each row As IXLRow In sheet.RowsUsed()
+            If row.RowNumber() > IntMemberExcelTitleRow Then
+                Dim info As New MemberType
+                info.Name = row.Cell(IntMemberExcelNameCol).GetString()
+                info.Tel = row.Cell(IntMemberExcelTelCol).GetString()
+                info.QQ = row.Cell(IntMemberExcelQQCol).GetString()
+                info.RemainMoney = row.Cell(IntMemberExcelRemainMoneyCol).GetValue(Of Decimal)()
+                members(info.Name) = info
+            End If
+        Next
+        Return members
+    End Function
 End Module

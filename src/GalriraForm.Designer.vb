@@ -51,4 +51,59 @@ Partial Class GalriraForm
     Friend WithEvents PanelMainDown As System.Windows.Forms.Panel
     Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
     Friend WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.PanelObjPath = New System.Windows.Forms.Panel
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.FilePath = New System.Windows.Forms.TextBox
+        Me.FilePathFind = New System.Windows.Forms.Button
+        Me.PanelObjPath.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'PanelObjPath
+        '
+        Me.PanelObjPath.Controls.Add(Me.Label1)
+        Me.PanelObjPath.Controls.Add(Me.FilePath)
+        Me.PanelObjPath.Controls.Add(Me.FilePathFind)
+        Me.PanelObjPath.Location = New System.Drawing.Point(0, 0)
+        Me.PanelObjPath.Name = "PanelObjPath"
+        Me.PanelObjPath.Size = New System.Drawing.Size(640, 36)
+        Me.PanelObjPath.TabIndex = 0
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(8, 12)
+        Me.Label1.Name = "Label1"
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "对象文件"
+        '
+        'FilePath
+        '
+        Me.FilePath.Location = New System.Drawing.Point(72, 8)
+        Me.FilePath.Name = "FilePath"
+        Me.FilePath.Size = New System.Drawing.Size(472, 19)
+        Me.FilePath.TabIndex = 1
+        '
+        'FilePathFind
+        '
+        Me.FilePathFind.Location = New System.Drawing.Point(552, 6)
+        Me.FilePathFind.Name = "FilePathFind"
+        Me.FilePathFind.Size = New System.Drawing.Size(75, 23)
+        Me.FilePathFind.TabIndex = 2
+        Me.FilePathFind.Text = "浏览..."
+        '
+        'GalriraForm
+        '
+        Me.AllowDrop = True
+        Me.ClientSize = New System.Drawing.Size(640, 480)
+        Me.Controls.Add(Me.PanelObjPath)
+        Me.Name = "GalriraForm"
+        Me.Text = "GalriraForm"
+        Me.PanelObjPath.ResumeLayout(False)
+        Me.PanelObjPath.PerformLayout()
+        Me.ResumeLayout(False)
+    End Sub
 End Class

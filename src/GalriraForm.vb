@@ -13,6 +13,8 @@ Public Class GalriraForm
     Implements GalriraCom.Com.IFormHeaderSetable
     Implements GalriraCom.Com.IFormBackGroundSetable
 
+    Public PauseFlg As Boolean
+
     ''' <summary>
     ''' Handlers are attached once per instance, so every derived screen gets them without
     ''' wiring its own.
@@ -23,6 +25,27 @@ Public Class GalriraForm
         AddHandler DragEnter, AddressOf GalriraForm_DragEnter
         AddHandler DragDrop, AddressOf GalriraForm_DragDrop
     End Sub
+
+#Region "ロード・ドラッグ_イベント設定"
+    Private Sub GalriraForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        InitFirstFile()
+        SubPageLoad()
+    End Sub
+
+    ' 只接受文件的拖放
+    Private Sub GalriraForm_DragEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.None
+        End If
+    End Sub
+
+    ' 拖放的第一个文件放入 FilePath
+    Private Sub GalriraForm_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs)
+        FilePath.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
+    End Sub
+#End Region
 
 #Region "ヘッダー隠す_提起"
     Public Overridable Sub HideHeader() Implements IFormBackGroundSetable.HideHeader
@@ -141,6 +164,17 @@ Public Class GalriraForm
     ''' </summary>
     Private Sub SimpleVersion2NormalVersionClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilePathFind.Click
         FilePathFindClick()
+    End Sub
+#End Region
+
+#Region "FilePathFind_提起"
+    ' 用文件对话框选择文件, 放入 FilePath
+    Public Overridable Sub FilePathFindClick()
+        Using dialog As New OpenFileDialog
+            If dialog.ShowDialog(Me) = DialogResult.OK Then
+                FilePath.Text = dialog.FileName
+            End If
+        End Using
     End Sub
 #End Region
 

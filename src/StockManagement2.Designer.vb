@@ -352,5 +352,377 @@ Partial Class StockManagement2
     Friend WithEvents Label102 As System.Windows.Forms.Label
     Public WithEvents BtnZeroStockHolderDelete As System.Windows.Forms.Button
     Friend WithEvents TxtShareMonth As System.Windows.Forms.TextBox
+
+	'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
+	<System.Diagnostics.DebuggerStepThrough()> _
+	Private Sub InitializeComponent()
+		Me.TpControl = New System.Windows.Forms.TabControl
+		Me.TabPage1 = New System.Windows.Forms.TabPage
+		Me.TabPage2 = New System.Windows.Forms.TabPage
+		Me.Label19 = New System.Windows.Forms.Label
+		Me.FilePersonalStockInfo = New System.Windows.Forms.TextBox
+		Me.RdoBuy = New System.Windows.Forms.RadioButton
+		Me.RdoBuyModify = New System.Windows.Forms.RadioButton
+		Me.RdoBuyCancel = New System.Windows.Forms.RadioButton
+		Me.rdoBuyBackForResign = New System.Windows.Forms.RadioButton
+		Me.rdoBuyBackCancel = New System.Windows.Forms.RadioButton
+		Me.Label4 = New System.Windows.Forms.Label
+		Me.txtName = New System.Windows.Forms.TextBox
+		Me.Label7 = New System.Windows.Forms.Label
+		Me.TxtId = New System.Windows.Forms.TextBox
+		Me.Label8 = New System.Windows.Forms.Label
+		Me.ComboDep = New System.Windows.Forms.ComboBox
+		Me.Label6 = New System.Windows.Forms.Label
+		Me.ComboPost = New System.Windows.Forms.ComboBox
+		Me.Label11 = New System.Windows.Forms.Label
+		Me.Label10 = New System.Windows.Forms.Label
+		Me.Label9 = New System.Windows.Forms.Label
+		Me.Label12 = New System.Windows.Forms.Label
+		Me.txtBaseNum = New System.Windows.Forms.TextBox
+		Me.txtBasePrice = New System.Windows.Forms.TextBox
+		Me.txtBaseMoney = New System.Windows.Forms.TextBox
+		Me.Label13 = New System.Windows.Forms.Label
+		Me.txtIdentityNum = New System.Windows.Forms.TextBox
+		Me.txtIdentityPrice = New System.Windows.Forms.TextBox
+		Me.txtIdentityMoney = New System.Windows.Forms.TextBox
+		Me.Label17 = New System.Windows.Forms.Label
+		Me.txtPostNum = New System.Windows.Forms.TextBox
+		Me.txtPostPrice = New System.Windows.Forms.TextBox
+		Me.txtPostMoney = New System.Windows.Forms.TextBox
+		Me.Label16 = New System.Windows.Forms.Label
+		Me.txtChangeObjDateTime = New System.Windows.Forms.TextBox
+		Me.BtnStockDeligateConfirm = New System.Windows.Forms.Button
+		Me.TpControl.SuspendLayout()
+		Me.TabPage1.SuspendLayout()
+		Me.TabPage2.SuspendLayout()
+		Me.SuspendLayout()
+		'
+		'TpControl
+		'
+		Me.TpControl.Controls.Add(Me.TabPage1)
+		Me.TpControl.Controls.Add(Me.TabPage2)
+		Me.TpControl.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+					Or System.Windows.Forms.AnchorStyles.Left) _
+					Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+		Me.TpControl.Location = New System.Drawing.Point(0, 36)
+		Me.TpControl.Name = "TpControl"
+		Me.TpControl.SelectedIndex = 0
+		Me.TpControl.Size = New System.Drawing.Size(640, 444)
+		Me.TpControl.TabIndex = 1
+		'
+		'TabPage1
+		'
+		Me.TabPage1.Controls.Add(Me.Label19)
+		Me.TabPage1.Controls.Add(Me.FilePersonalStockInfo)
+		Me.TabPage1.Location = New System.Drawing.Point(4, 22)
+		Me.TabPage1.Name = "TabPage1"
+		Me.TabPage1.Size = New System.Drawing.Size(632, 418)
+		Me.TabPage1.TabIndex = 0
+		Me.TabPage1.Text = "基本信息"
+		Me.TabPage1.UseVisualStyleBackColor = True
+		'
+		'TabPage2
+		'
+		Me.TabPage2.Controls.Add(Me.RdoBuy)
+		Me.TabPage2.Controls.Add(Me.RdoBuyModify)
+		Me.TabPage2.Controls.Add(Me.RdoBuyCancel)
+		Me.TabPage2.Controls.Add(Me.rdoBuyBackForResign)
+		Me.TabPage2.Controls.Add(Me.rdoBuyBackCancel)
+		Me.TabPage2.Controls.Add(Me.Label4)
+		Me.TabPage2.Controls.Add(Me.txtName)
+		Me.TabPage2.Controls.Add(Me.Label7)
+		Me.TabPage2.Controls.Add(Me.TxtId)
+		Me.TabPage2.Controls.Add(Me.Label8)
+		Me.TabPage2.Controls.Add(Me.ComboDep)
+		Me.TabPage2.Controls.Add(Me.Label6)
+		Me.TabPage2.Controls.Add(Me.ComboPost)
+		Me.TabPage2.Controls.Add(Me.Label11)
+		Me.TabPage2.Controls.Add(Me.Label10)
+		Me.TabPage2.Controls.Add(Me.Label9)
+		Me.TabPage2.Controls.Add(Me.Label12)
+		Me.TabPage2.Controls.Add(Me.txtBaseNum)
+		Me.TabPage2.Controls.Add(Me.txtBasePrice)
+		Me.TabPage2.Controls.Add(Me.txtBaseMoney)
+		Me.TabPage2.Controls.Add(Me.Label13)
+		Me.TabPage2.Controls.Add(Me.txtIdentityNum)
+		Me.TabPage2.Controls.Add(Me.txtIdentityPrice)
+		Me.TabPage2.Controls.Add(Me.txtIdentityMoney)
+		Me.TabPage2.Controls.Add(Me.Label17)
+		Me.TabPage2.Controls.Add(Me.txtPostNum)
+		Me.TabPage2.Controls.Add(Me.txtPostPrice)
+		Me.TabPage2.Controls.Add(Me.txtPostMoney)
+		Me.TabPage2.Controls.Add(Me.Label16)
+		Me.TabPage2.Controls.Add(Me.txtChangeObjDateTime)
+		Me.TabPage2.Controls.Add(Me.BtnStockDeligateConfirm)
+		Me.TabPage2.Location = New System.Drawing.Point(4, 22)
+		Me.TabPage2.Name = "TabPage2"
+		Me.TabPage2.Size = New System.Drawing.Size(632, 418)
+		Me.TabPage2.TabIndex = 1
+		Me.TabPage2.Text = "股份变动"
+		Me.TabPage2.UseVisualStyleBackColor = True
+		'
+		'Label19
+		'
+		Me.Label19.AutoSize = True
+		Me.Label19.Location = New System.Drawing.Point(16, 24)
+		Me.Label19.Name = "Label19"
+		Me.Label19.TabIndex = 0
+		Me.Label19.Text = "股份明细表"
+		'
+		'FilePersonalStockInfo
+		'
+		Me.FilePersonalStockInfo.Location = New System.Drawing.Point(120, 20)
+		Me.FilePersonalStockInfo.Name = "FilePersonalStockInfo"
+		Me.FilePersonalStockInfo.Size = New System.Drawing.Size(400, 19)
+		Me.FilePersonalStockInfo.TabIndex = 1
+		'
+		'RdoBuy
+		'
+		Me.RdoBuy.Checked = True
+		Me.RdoBuy.Location = New System.Drawing.Point(16, 16)
+		Me.RdoBuy.Name = "RdoBuy"
+		Me.RdoBuy.Size = New System.Drawing.Size(84, 19)
+		Me.RdoBuy.TabIndex = 0
+		Me.RdoBuy.Text = "购买"
+		'
+		'RdoBuyModify
+		'
+		Me.RdoBuyModify.Location = New System.Drawing.Point(104, 16)
+		Me.RdoBuyModify.Name = "RdoBuyModify"
+		Me.RdoBuyModify.Size = New System.Drawing.Size(84, 19)
+		Me.RdoBuyModify.TabIndex = 1
+		Me.RdoBuyModify.Text = "购买修改"
+		'
+		'RdoBuyCancel
+		'
+		Me.RdoBuyCancel.Location = New System.Drawing.Point(192, 16)
+		Me.RdoBuyCancel.Name = "RdoBuyCancel"
+		Me.RdoBuyCancel.Size = New System.Drawing.Size(84, 19)
+		Me.RdoBuyCancel.TabIndex = 2
+		Me.RdoBuyCancel.Text = "购买取消"
+		'
+		'rdoBuyBackForResign
+		'
+		Me.rdoBuyBackForResign.Location = New System.Drawing.Point(280, 16)
+		Me.rdoBuyBackForResign.Name = "rdoBuyBackForResign"
+		Me.rdoBuyBackForResign.Size = New System.Drawing.Size(84, 19)
+		Me.rdoBuyBackForResign.TabIndex = 3
+		Me.rdoBuyBackForResign.Text = "离职回购"
+		'
+		'rdoBuyBackCancel
+		'
+		Me.rdoBuyBackCancel.Location = New System.Drawing.Point(368, 16)
+		Me.rdoBuyBackCancel.Name = "rdoBuyBackCancel"
+		Me.rdoBuyBackCancel.Size = New System.Drawing.Size(84, 19)
+		Me.rdoBuyBackCancel.TabIndex = 4
+		Me.rdoBuyBackCancel.Text = "回购取消"
+		'
+		'Label4
+		'
+		Me.Label4.AutoSize = True
+		Me.Label4.Location = New System.Drawing.Point(16, 56)
+		Me.Label4.Name = "Label4"
+		Me.Label4.TabIndex = 5
+		Me.Label4.Text = "姓名"
+		'
+		'txtName
+		'
+		Me.txtName.Location = New System.Drawing.Point(80, 52)
+		Me.txtName.Name = "txtName"
+		Me.txtName.Size = New System.Drawing.Size(120, 19)
+		Me.txtName.TabIndex = 6
+		'
+		'Label7
+		'
+		Me.Label7.AutoSize = True
+		Me.Label7.Location = New System.Drawing.Point(216, 56)
+		Me.Label7.Name = "Label7"
+		Me.Label7.TabIndex = 7
+		Me.Label7.Text = "证件号码"
+		'
+		'TxtId
+		'
+		Me.TxtId.Location = New System.Drawing.Point(296, 52)
+		Me.TxtId.Name = "TxtId"
+		Me.TxtId.Size = New System.Drawing.Size(160, 19)
+		Me.TxtId.TabIndex = 8
+		'
+		'Label8
+		'
+		Me.Label8.AutoSize = True
+		Me.Label8.Location = New System.Drawing.Point(16, 88)
+		Me.Label8.Name = "Label8"
+		Me.Label8.TabIndex = 9
+		Me.Label8.Text = "部门"
+		'
+		'ComboDep
+		'
+		Me.ComboDep.Location = New System.Drawing.Point(80, 84)
+		Me.ComboDep.Name = "ComboDep"
+		Me.ComboDep.Size = New System.Drawing.Size(120, 19)
+		Me.ComboDep.TabIndex = 10
+		'
+		'Label6
+		'
+		Me.Label6.AutoSize = True
+		Me.Label6.Location = New System.Drawing.Point(216, 88)
+		Me.Label6.Name = "Label6"
+		Me.Label6.TabIndex = 11
+		Me.Label6.Text = "岗位"
+		'
+		'ComboPost
+		'
+		Me.ComboPost.Location = New System.Drawing.Point(296, 84)
+		Me.ComboPost.Name = "ComboPost"
+		Me.ComboPost.Size = New System.Drawing.Size(160, 19)
+		Me.ComboPost.TabIndex = 12
+		'
+		'Label11
+		'
+		Me.Label11.AutoSize = True
+		Me.Label11.Location = New System.Drawing.Point(80, 124)
+		Me.Label11.Name = "Label11"
+		Me.Label11.TabIndex = 13
+		Me.Label11.Text = "数量"
+		'
+		'Label10
+		'
+		Me.Label10.AutoSize = True
+		Me.Label10.Location = New System.Drawing.Point(176, 124)
+		Me.Label10.Name = "Label10"
+		Me.Label10.TabIndex = 14
+		Me.Label10.Text = "单价"
+		'
+		'Label9
+		'
+		Me.Label9.AutoSize = True
+		Me.Label9.Location = New System.Drawing.Point(272, 124)
+		Me.Label9.Name = "Label9"
+		Me.Label9.TabIndex = 15
+		Me.Label9.Text = "金额"
+		'
+		'Label12
+		'
+		Me.Label12.AutoSize = True
+		Me.Label12.Location = New System.Drawing.Point(16, 148)
+		Me.Label12.Name = "Label12"
+		Me.Label12.TabIndex = 16
+		Me.Label12.Text = "基本"
+		'
+		'txtBaseNum
+		'
+		Me.txtBaseNum.Location = New System.Drawing.Point(80, 144)
+		Me.txtBaseNum.Name = "txtBaseNum"
+		Me.txtBaseNum.Size = New System.Drawing.Size(88, 19)
+		Me.txtBaseNum.TabIndex = 17
+		'
+		'txtBasePrice
+		'
+		Me.txtBasePrice.Location = New System.Drawing.Point(176, 144)
+		Me.txtBasePrice.Name = "txtBasePrice"
+		Me.txtBasePrice.Size = New System.Drawing.Size(88, 19)
+		Me.txtBasePrice.TabIndex = 18
+		'
+		'txtBaseMoney
+		'
+		Me.txtBaseMoney.Location = New System.Drawing.Point(272, 144)
+		Me.txtBaseMoney.Name = "txtBaseMoney"
+		Me.txtBaseMoney.Size = New System.Drawing.Size(88, 19)
+		Me.txtBaseMoney.TabIndex = 19
+		'
+		'Label13
+		'
+		Me.Label13.AutoSize = True
+		Me.Label13.Location = New System.Drawing.Point(16, 176)
+		Me.Label13.Name = "Label13"
+		Me.Label13.TabIndex = 20
+		Me.Label13.Text = "身份"
+		'
+		'txtIdentityNum
+		'
+		Me.txtIdentityNum.Location = New System.Drawing.Point(80, 172)
+		Me.txtIdentityNum.Name = "txtIdentityNum"
+		Me.txtIdentityNum.Size = New System.Drawing.Size(88, 19)
+		Me.txtIdentityNum.TabIndex = 21
+		'
+		'txtIdentityPrice
+		'
+		Me.txtIdentityPrice.Location = New System.Drawing.Point(176, 172)
+		Me.txtIdentityPrice.Name = "txtIdentityPrice"
+		Me.txtIdentityPrice.Size = New System.Drawing.Size(88, 19)
+		Me.txtIdentityPrice.TabIndex = 22
+		'
+		'txtIdentityMoney
+		'
+		Me.txtIdentityMoney.Location = New System.Drawing.Point(272, 172)
+		Me.txtIdentityMoney.Name = "txtIdentityMoney"
+		Me.txtIdentityMoney.Size = New System.Drawing.Size(88, 19)
+		Me.txtIdentityMoney.TabIndex = 23
+		'
+		'Label17
+		'
+		Me.Label17.AutoSize = True
+		Me.Label17.Location = New System.Drawing.Point(16, 204)
+		Me.Label17.Name = "Label17"
+		Me.Label17.TabIndex = 24
+		Me.Label17.Text = "岗位"
+		'
+		'txtPostNum
+		'
+		Me.txtPostNum.Location = New System.Drawing.Point(80, 200)
+		Me.txtPostNum.Name = "txtPostNum"
+		Me.txtPostNum.Size = New System.Drawing.Size(88, 19)
+		Me.txtPostNum.TabIndex = 25
+		'
+		'txtPostPrice
+		'
+		Me.txtPostPrice.Location = New System.Drawing.Point(176, 200)
+		Me.txtPostPrice.Name = "txtPostPrice"
+		Me.txtPostPrice.Size = New System.Drawing.Size(88, 19)
+		Me.txtPostPrice.TabIndex = 26
+		'
+		'txtPostMoney
+		'
+		Me.txtPostMoney.Location = New System.Drawing.Point(272, 200)
+		Me.txtPostMoney.Name = "txtPostMoney"
+		Me.txtPostMoney.Size = New System.Drawing.Size(88, 19)
+		Me.txtPostMoney.TabIndex = 27
+		'
+		'Label16
+		'
+		Me.Label16.AutoSize = True
+		Me.Label16.Location = New System.Drawing.Point(16, 240)
+		Me.Label16.Name = "Label16"
+		Me.Label16.TabIndex = 28
+		Me.Label16.Text = "变动日期"
+		'
+		'txtChangeObjDateTime
+		'
+		Me.txtChangeObjDateTime.Location = New System.Drawing.Point(80, 236)
+		Me.txtChangeObjDateTime.Name = "txtChangeObjDateTime"
+		Me.txtChangeObjDateTime.Size = New System.Drawing.Size(120, 19)
+		Me.txtChangeObjDateTime.TabIndex = 29
+		'
+		'BtnStockDeligateConfirm
+		'
+		Me.BtnStockDeligateConfirm.Location = New System.Drawing.Point(80, 272)
+		Me.BtnStockDeligateConfirm.Name = "BtnStockDeligateConfirm"
+		Me.BtnStockDeligateConfirm.Size = New System.Drawing.Size(75, 23)
+		Me.BtnStockDeligateConfirm.TabIndex = 30
+		Me.BtnStockDeligateConfirm.Text = "确定"
+		'
+		'StockManagement2
+		'
+		Me.ClientSize = New System.Drawing.Size(640, 480)
+		Me.Controls.Add(Me.TpControl)
+		Me.Name = "StockManagement2"
+		Me.Text = "股份管理"
+		Me.TpControl.ResumeLayout(False)
+		Me.TabPage1.ResumeLayout(False)
+		Me.TabPage1.PerformLayout()
+		Me.TabPage2.ResumeLayout(False)
+		Me.TabPage2.PerformLayout()
+		Me.ResumeLayout(False)
+	End Sub
 #End Region
 End Class

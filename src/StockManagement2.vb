@@ -127,7 +127,84 @@ Partial Friend Class StockManagement2
     ''' Ignores sender and e, so every control wired here runs the same ExecuteCurrentAction,
     ''' whichever control raised the event.
     ''' </summary>
-    Private Sub ExecuteHandler(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExecuteHandler(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStockDeligateConfirm.Click
         ExecuteCurrentAction()
+    End Sub
+
+    ''' <summary>
+    ''' 计算各类股份的金额, 把这次变动作为一行追加到股份明细表
+    ''' </summary>
+    Private Sub ExecuteCurrentAction()
+        StrFilePersonalStockInfoFullPath = FilePersonalStockInfo.Text
+        If StrFilePersonalStockInfoFullPath = "" OrElse Not System.IO.File.Exists(StrFilePersonalStockInfoFullPath) Then
+            MsgBox("股份明细表不存在。")
+            Exit Sub
+        End If
+        If txtName.Text = "" Then
+            MsgBox("请输入姓名。")
+            Exit Sub
+        End If
+
+        NumBase = CDec(Val(txtBaseNum.Text))
+        NumIdentity = CDec(Val(txtIdentityNum.Text))
+        NumPost = CDec(Val(txtPostNum.Text))
+        PriceBase = CDec(Val(txtBasePrice.Text))
+        PriceIdentity = CDec(Val(txtIdentityPrice.Text))
+        PricePost = CDec(Val(txtPostPrice.Text))
+        MoneyBase = NumBase * PriceBase
+        MoneyIdentity = NumIdentity * PriceIdentity
+        MoneyPost = NumPost * PricePost
+        txtBaseMoney.Text = MoneyBase.ToString("G29")
+        txtIdentityMoney.Text = MoneyIdentity.ToString("G29")
+        txtPostMoney.Text = MoneyPost.ToString("G29")
+
+        stockInfo = New StockType
+        stockInfo.strStockExcelName = txtName.Text
+        stockInfo.strStockExcelId = TxtId.Text
+        stockInfo.strStockExcelDep = ComboDep.Text
+        stockInfo.strStockExcelPost = ComboPost.Text
+        stockInfo.decStockExcelBaseNum = NumBase
+        stockInfo.decStockExcelBaseMoney = MoneyBase
+        stockInfo.decStockExcelIdentityNum = NumIdentity
+        stockInfo.decStockExcelIdentityMoney = MoneyIdentity
+        stockInfo.decStockExcelPostNum = NumPost
+        stockInfo.decStockExcelPostMoney = MoneyPost
+        stockInfo.decStockExcelTotalNum = NumBase + NumIdentity + NumPost
+        stockInfo.decStockExcelTotalMoney = MoneyBase + MoneyIdentity + MoneyPost
+        If RdoBuy.Checked Then
+            stockInfo.strStockExcelChange = StrStockBuy
+        ElseIf RdoBuyModify.Checked Then
+            stockInfo.strStockExcelChange = StrStockBuyModify
+        ElseIf RdoBuyCancel.Checked Then
+            stockInfo.strStockExcelChange = StrStockBuyCancel
+        ElseIf rdoBuyBackForResign.Checked Then
+            stockInfo.strStockExcelChange = StrStockBuyBack
+        ElseIf rdoBuyBackCancel.Checked Then
+            stockInfo.strStockExcelChange = StrStockBuyBackCancel
+        End If
+        stockInfo.strStockExcelChangeDate = txtChangeObjDateTime.Text
+
+        Using book As New XLWorkbook(StrFilePersonalStockInfoFullPath)
+            Dim sheet As IXLWorksheet = book.Worksheet(1)
+            Dim row As Integer = IntStockExcelStartRow
+            If sheet.LastRowUsed() IsNot Nothing AndAlso sheet.LastRowUsed().RowNumber() >= row Then
+                row = sheet.LastRowUsed().RowNumber() + 1
+            End If
+            sheet.Cell(row, IntStockExcelNameCol).Value = stockInfo.strStockExcelName
+            sheet.Cell(row, IntStockExcelIdCol).Value = stockInfo.strStockExcelId
+            sheet.Cell(row, IntStockExcelDepCol).Value = stockInfo.strStockExcelDep
+            sheet.Cell(row, IntStockExcelPostCol).Value = stockInfo.strStockExcelPost
+            sheet.Cell(row, IntStockExcelBaseNumCol).Value = stockInfo.decStockExcelBaseNum
+            sheet.Cell(row, IntStockExcelBaseMoneyCol).Value = stockInfo.decStockExcelBaseMoney
+            sheet.Cell(row, IntStockExcelIdentityNumCol).Value = stockInfo.decStockExcelIdentityNum
+            sheet.Cell(row, IntStockExcelIdentityMoneyCol).Value = stockInfo.decStockExcelIdentityMoney
+            sheet.Cell(row, IntStockExcelPostNumCol).Value = stockInfo.decStockExcelPostNum
+            sheet.Cell(row, IntStockExcelPostMoneyCol).Value = stockInfo.decStockExcelPostMoney
+            sheet.Cell(row, IntStockExcelTotalNumCol).Value = stockInfo.decStockExcelTotalNum
+            sheet.Cell(row, IntStockExcelTotalMoneyCol).Value = stockInfo.decStockExcelTotalMoney
+            sheet.Cell(row, IntStockExcelChangeCol).Value = stockInfo.strStockExcelChange
+            sheet.Cell(row, IntStockExcelChangeDateCol).Value = stockInfo.strStockExcelChangeDate
+            book.Save()
+        End Using
     End Sub
 End Class

@@ -11,6 +11,11 @@ Namespace My
             Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.StandardBookTool.LoadForm
+        End Sub
+
     End Class
 
 End Namespace
