@@ -186,10 +186,9 @@ Partial Friend Class StockManagement2
 
         Using book As New XLWorkbook(StrFilePersonalStockInfoFullPath)
             Dim sheet As IXLWorksheet = book.Worksheet(1)
+            Dim lastRow As IXLRow = sheet.LastRowUsed()
             Dim row As Integer = IntStockExcelStartRow
-            If sheet.LastRowUsed() IsNot Nothing AndAlso sheet.LastRowUsed().RowNumber() >= row Then
-                row = sheet.LastRowUsed().RowNumber() + 1
-            End If
+            If lastRow IsNot Nothing AndAlso lastRow.RowNumber() >= row Then row = lastRow.RowNumber() + 1
             sheet.Cell(row, IntStockExcelNameCol).Value = stockInfo.strStockExcelName
             sheet.Cell(row, IntStockExcelIdCol).Value = stockInfo.strStockExcelId
             sheet.Cell(row, IntStockExcelDepCol).Value = stockInfo.strStockExcelDep

@@ -41,7 +41,7 @@ Public Class MemberTests
                                  listed.Add(String.Join("|", item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(subItem) subItem.Text)))
                              Next
                              list.Items(0).Selected = True
-                             FindControl(Of Button)(dialog, "BtnConfirm").PerformClick()
+                             CType(dialog, BaseInfoSelect).BtnConfirm.PerformClick()
                          End Sub)
         screen.BtnNameFind.PerformClick()
         Assert.Equal(New String() {"张三|13900000001|20001|150", "李四|13800000002|10002|200", "王五|13800000003|10003|300"}, listed)
@@ -62,10 +62,10 @@ Public Class MemberTests
                                                   said = True
                                                   message.Close()
                                               End Sub)
-                             FindControl(Of Button)(dialog, "BtnConfirm").PerformClick()
+                             CType(dialog, BaseInfoSelect).BtnConfirm.PerformClick()
                              stayedOpen = dialog.Visible
                              FindControl(Of ListView)(dialog, "Meisai").Items(1).Selected = True
-                             FindControl(Of Button)(dialog, "BtnCancel").PerformClick()
+                             CType(dialog, BaseInfoSelect).BtnCancel.PerformClick()
                          End Sub)
         screen.BtnNameFind.PerformClick()
         Assert.True(said)

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' 测试用: 画面的打开, 对话框的应答, 临时工作簿
@@ -40,7 +38,7 @@ Module TestHelper
     ''' 调用控件的 Protected 事件方法(OnDragEnter 等)
     ''' </summary>
     Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {e})
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {e})
     End Sub
 
     ''' <summary>
