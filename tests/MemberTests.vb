@@ -56,19 +56,16 @@ Public Class MemberTests
         Dim screen As MemberManagement = OpenScreen()
         screen.txtName.Text = "原来"
         Dim stayedOpen As Boolean = False
-        Dim said As Boolean = False
+        Dim said As Func(Of Boolean) = Nothing
         AnswerNextDialog(Sub(dialog)
-                             AnswerNextDialog(Sub(message)
-                                                  said = True
-                                                  message.Close()
-                                              End Sub)
+                             said = CloseNextMessage()
                              CType(dialog, BaseInfoSelect).BtnConfirm.PerformClick()
                              stayedOpen = dialog.Visible
                              FindControl(Of ListView)(dialog, "Meisai").Items(1).Selected = True
                              CType(dialog, BaseInfoSelect).BtnCancel.PerformClick()
                          End Sub)
         screen.BtnNameFind.PerformClick()
-        Assert.True(said)
+        Assert.True(said())
         Assert.True(stayedOpen)
         Assert.Equal("原来", screen.txtName.Text)
     End Sub
@@ -100,14 +97,10 @@ Public Class MemberTests
         screen.TpControl.SelectedIndex = 2
         screen.TxtTotalMoney.Text = "90"
         For Each names As String In New String() {" , ", "张三,赵六"}
-            Dim said As Boolean = False
-            AnswerNextDialog(Sub(message)
-                                 said = True
-                                 message.Close()
-                             End Sub)
+            Dim said As Func(Of Boolean) = CloseNextMessage()
             screen.TxtSelectedName.Text = names
             screen.BtnShareProphitsConfirm.PerformClick()
-            Assert.True(said)
+            Assert.True(said())
             Assert.Equal(5, ReadRows(book, 7).Count)
         Next
     End Sub

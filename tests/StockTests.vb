@@ -61,13 +61,9 @@ Public Class StockTests
             screen.FilePersonalStockInfo.Text = book
             screen.txtName.Text = "王"
             missing()
-            Dim said As Boolean = False
-            AnswerNextDialog(Sub(message)
-                                 said = True
-                                 message.Close()
-                             End Sub)
+            Dim said As Func(Of Boolean) = CloseNextMessage()
             screen.BtnStockDeligateConfirm.PerformClick()
-            Assert.True(said)
+            Assert.True(said())
         Next
         Assert.Equal(1, ReadRows(book, 14).Count)
         Assert.False(IO.File.Exists(book & ".missing"))

@@ -26,6 +26,18 @@ Module TestHelper
         timer.Start()
     End Sub
 
+    ''' <summary>
+    ''' 下一个消息框出现时关闭它; 返回的函数告诉它是否出现过
+    ''' </summary>
+    Public Function CloseNextMessage() As Func(Of Boolean)
+        Dim said As Boolean = False
+        AnswerNextDialog(Sub(message)
+                             said = True
+                             message.Close()
+                         End Sub)
+        Return Function() said
+    End Function
+
     Private Function ModalForms() As List(Of Form)
         Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
     End Function
