@@ -37,8 +37,9 @@ Partial Friend Class MemberManagement
     End Property
 
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' Every close request is cancelled, so this form is never closed through Closing.
+        ' 关闭请求都取消, 画面只隐藏; LoadForm 再次打开时显示同一画面
         e.Cancel = True
+        Me.Hide()
     End Sub
 
     Private Sub ItemBuy_StripMenuItemClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -73,6 +74,10 @@ Partial Friend Class MemberManagement
         TxtTelObj = TxtTel
         TxtQQObj = TxtQQ
         TxtRemainMoney = txtMoneyRemain
+        If StrFileMemberInfoFullPath = "" OrElse Not System.IO.File.Exists(StrFileMemberInfoFullPath) Then
+            MsgBox("会员表不存在。")
+            Exit Sub
+        End If
         Using selectForm As New BaseInfoSelect
             selectForm.ShowDialog(Me)
         End Using
@@ -90,6 +95,10 @@ Partial Friend Class MemberManagement
     ''' 活动的总金额由参加的会员平均分摊, 每人一行追加到会员表
     ''' </summary>
     Private Sub BtnExpense_Click()
+        If StrFileMemberInfoFullPath = "" OrElse Not System.IO.File.Exists(StrFileMemberInfoFullPath) Then
+            MsgBox("会员表不存在。")
+            Exit Sub
+        End If
         Dim names As New List(Of String)
         For Each name As String In TxtSelectedName.Text.Split(","c, "，"c)
             If name.Trim() <> "" Then names.Add(name.Trim())

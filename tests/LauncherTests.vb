@@ -46,10 +46,12 @@ Public Class LauncherTests
     End Sub
 
     <Fact>
-    Public Sub LedgerButtons_OpenTheScreenOfThePageShown_AndTheSameOneAgain()
+    Public Sub LedgerButtons_OpenTheScreenOfThePageShown_AndTheClosedMemberScreenAgain()
         ShownLoadForm(False).BtnMember.PerformClick()
         Dim member As MemberManagement = Global.StandardBookTool.My.MyProject.Forms.MemberManagement
         Assert.True(member.Visible)
+        member.Close()
+        Assert.False(member.Visible)
         ShownLoadForm(True).BtnStockImage.PerformClick()
         Dim stock As StockManagement2 = Global.StandardBookTool.My.MyProject.Forms.StockManagement2
         Assert.True(stock.Visible)

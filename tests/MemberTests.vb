@@ -104,4 +104,20 @@ Public Class MemberTests
             Assert.Equal(5, ReadRows(book, 7).Count)
         Next
     End Sub
+
+    <Fact>
+    Public Sub NoWorkbook_LookupAndExpense_SaySo()
+        Dim screen As MemberManagement = OpenScreen()
+        screen.TpControl.SelectedIndex = 0
+        screen.FileMemberInfo.Text = book & ".missing"
+        screen.BtnBaseInfoSet.PerformClick()
+        screen.TxtSelectedName.Text = "张三"
+        For Each button As Button In New Button() {screen.BtnShareProphitsConfirm, screen.BtnNameFind}
+            screen.TpControl.SelectedTab = CType(button.Parent, TabPage)
+            Dim said As Func(Of Boolean) = CloseNextMessage()
+            button.PerformClick()
+            Assert.True(said())
+        Next
+        Assert.False(IO.File.Exists(book & ".missing"))
+    End Sub
 End Class
