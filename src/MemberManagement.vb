@@ -74,7 +74,7 @@ Partial Friend Class MemberManagement
         TxtTelObj = TxtTel
         TxtQQObj = TxtQQ
         TxtRemainMoney = txtMoneyRemain
-        If StrFileMemberInfoFullPath = "" OrElse Not System.IO.File.Exists(StrFileMemberInfoFullPath) Then
+        If Not System.IO.File.Exists(StrFileMemberInfoFullPath) Then
             MsgBox("会员表不存在。")
             Exit Sub
         End If
@@ -95,7 +95,7 @@ Partial Friend Class MemberManagement
     ''' 活动的总金额由参加的会员平均分摊, 每人一行追加到会员表
     ''' </summary>
     Private Sub BtnExpense_Click()
-        If StrFileMemberInfoFullPath = "" OrElse Not System.IO.File.Exists(StrFileMemberInfoFullPath) Then
+        If Not System.IO.File.Exists(StrFileMemberInfoFullPath) Then
             MsgBox("会员表不存在。")
             Exit Sub
         End If

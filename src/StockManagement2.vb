@@ -136,7 +136,7 @@ Partial Friend Class StockManagement2
     ''' </summary>
     Private Sub ExecuteCurrentAction()
         StrFilePersonalStockInfoFullPath = FilePersonalStockInfo.Text
-        If StrFilePersonalStockInfoFullPath = "" OrElse Not System.IO.File.Exists(StrFilePersonalStockInfoFullPath) Then
+        If Not System.IO.File.Exists(StrFilePersonalStockInfoFullPath) Then
             MsgBox("股份明细表不存在。")
             Exit Sub
         End If
