@@ -159,10 +159,9 @@ Public Class GalriraForm
 
 #Region "FilePathFind DirFilePathFind_イベント設定"
     ''' <summary>
-    ''' Bound to FilePathFind clicks; forwards to FilePathFindClick whatever the handler name
-    ''' says.
+    ''' Bound to FilePathFind clicks; forwards to FilePathFindClick.
     ''' </summary>
-    Private Sub SimpleVersion2NormalVersionClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilePathFind.Click
+    Private Sub FilePathFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilePathFind.Click
         FilePathFindClick()
     End Sub
 #End Region
