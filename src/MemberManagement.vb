@@ -36,7 +36,7 @@ Partial Friend Class MemberManagement
         End Set
     End Property
 
-    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub MemberManagement_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' 关闭请求都取消, 画面只隐藏; LoadForm 再次打开时显示同一画面
         e.Cancel = True
         Me.Hide()
