@@ -87,7 +87,7 @@ Public Class MemberTests
         Assert.Equal(New String() {"李四", "13800000002", "10002", "-45", "155"}, rows(6).Take(5))
         Assert.Equal(StrMinusMoney & "聚餐", rows(6)(6))
         Using written As New XLWorkbook(book)
-            Assert.Equal(New Date(2026, 3, 1), written.Worksheet(1).Cell(7, 6).GetDateTime())
+            Assert.Equal(New Date(2026, 3, 1), written.Worksheet(1).Cell(7, IntMemberExcelChangeDayCol).GetDateTime())
         End Using
     End Sub
 
